@@ -25,4 +25,22 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DefaultsListSevenOfTheEmployees()
+        Dim names = {"Ada Brook", "Ben Carter", "Cora Dale", "Dan Ellis", "Eva Ford", "Finn Gray", "Gwen Hale"}
+        Dim depts = {"Sales", "Sales", "Sales", "Marketing", "Marketing", "Support", "Support"}
+        Dim expected As New List(Of String) From {"<employees >"}
+        For i = 0 To 6
+            expected.Add(String.Format("  <employee id=""{0}"" dept=""{1}"" >", i + 1, depts(i)))
+            expected.Add("    " & names(i))
+            expected.Add("  </employee>")
+        Next
+        expected.Add("</employees>")
+
+        Using form As New Async_VB.Form1
+            form.Show()
+            Assert.Equal(expected, PressGo(form))
+        End Using
+    End Sub
+
 End Class
